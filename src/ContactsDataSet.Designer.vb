@@ -651,3 +651,52 @@ Public Class ContactsDataSet
         End Property
     End Class
 End Class
+
+Namespace ContactsDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and saves the Contacts table of Contacts.db, the data file beside the add-in's assembly.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ContactsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim folder As String = Global.System.IO.Path.GetDirectoryName(New Global.System.Uri(GetType(ContactsTableAdapter).Assembly.CodeBase).LocalPath)
+            Dim connection As New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & Global.System.IO.Path.Combine(folder, "Contacts.db"))
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT FirstName, LastName, EmailAddress, ID, ContactID, CompanyName FROM Contacts", connection)
+            Me._adapter.InsertCommand = New Global.Mono.Data.Sqlite.SqliteCommand("INSERT INTO Contacts (FirstName, LastName, EmailAddress, ContactID, CompanyName) VALUES (@FirstName, @LastName, @EmailAddress, @ContactID, @CompanyName); SELECT ID FROM Contacts WHERE ID = last_insert_rowid()", connection)
+            For Each column As String In New String() {"FirstName", "LastName", "EmailAddress", "ContactID", "CompanyName"}
+                Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@" & column) With {.SourceColumn = column})
+            Next
+        End Sub
+        
+        Public Overridable Function FillContacts(ByVal dataTable As ContactsDataSet.ContactsDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        '''<summary>
+        '''Inserts the row when it is new; the database's ID is read back into it.
+        '''</summary>
+        Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+    End Class
+End Namespace
