@@ -21,17 +21,20 @@ Public Class AddInTests
         Next
     End Sub
 
-    ''' <summary>Runs the given SQL on the add-in's data file and returns the first value it reads.</summary>
-    Private Shared Function Database(ByVal sql As String) As Object
+    ''' <summary>Runs the given SQL, with values for @p0, @p1 and so on, on the add-in's data file and returns the first value it reads.</summary>
+    Private Shared Function Database(ByVal sql As String, ByVal ParamArray values() As Object) As Object
         Dim file As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ThisAddIn).Assembly.CodeBase).LocalPath), "Contacts.db")
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file), command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
             connection.Open()
             Return command.ExecuteScalar()
         End Using
     End Function
 
     Private Shared Sub AddToDatabase(ByVal firstName As String, ByVal emailAddress As String)
-        Database($"INSERT INTO Contacts (FirstName, LastName, EmailAddress, ContactID, CompanyName) VALUES ('{firstName}', 'Last', '{emailAddress}', 1, 'Company')")
+        Database("INSERT INTO Contacts (FirstName, LastName, EmailAddress, ContactID, CompanyName) VALUES (@p0, 'Last', @p1, 1, 'Company')", firstName, emailAddress)
     End Sub
 
     Private Function StartAddIn() As Contacts
@@ -96,7 +99,7 @@ Public Class AddInTests
 
         Assert.Equal({"Company|ada@example.com|Last|Ada", "Company|alan@example.com|Last|Alan"}, Listed(pane))
 
-        Database("DELETE FROM Contacts WHERE FirstName = 'Ada'")
+        Database("DELETE FROM Contacts WHERE FirstName = @p0", "Ada")
         Assert.Equal(1, pane.ContactsTableAdapter.FillContacts(pane.ContactsDataSet.Contacts))
         Assert.Equal({"Company|alan@example.com|Last|Alan"}, Listed(pane))
     End Sub
@@ -166,8 +169,8 @@ Public Class AddInTests
         AddThroughDialog(pane, "", "Alan", "alan@example.com")
 
         Assert.Equal({"Company|grace@example.com|Last|Grace", "Company|alan@example.com|Last|Alan"}, Listed(pane))
-        Assert.Equal(42L, Database("SELECT ContactID FROM Contacts WHERE FirstName = 'Grace'"))
-        Assert.Equal(DBNull.Value, Database("SELECT ContactID FROM Contacts WHERE FirstName = 'Alan'"))
+        Assert.Equal(42L, Database("SELECT ContactID FROM Contacts WHERE FirstName = @p0", "Grace"))
+        Assert.Equal(DBNull.Value, Database("SELECT ContactID FROM Contacts WHERE FirstName = @p0", "Alan"))
         Assert.Equal(Listed(pane), Listed(StartAddIn()))
     End Sub
 
