@@ -25,6 +25,8 @@ Public Class Contacts
 
     Private Sub SendEmails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendEmails.Click
         thisInspector = Globals.ThisAddIn.Application.ActiveInspector
+        ' With no compose window open, or one that holds no mail message, there is nothing to send.
+        If thisInspector Is Nothing OrElse Not TypeOf thisInspector.CurrentItem Is Outlook.MailItem Then Return
         thisMessage = thisInspector.CurrentItem
         bContinue = True
         Dim newEmailItem As Outlook.MailItem

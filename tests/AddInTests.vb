@@ -66,6 +66,19 @@ Public Class AddInTests
         timer.Start()
     End Sub
 
+    ''' <summary>Closes the next message box once it is shown over the ContactInfo dialog.</summary>
+    Private Shared Sub WhenMessageBoxOpens()
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not TypeOf f Is ContactInfo)
+                If box Is Nothing Then Return
+                timer.Dispose()
+                box.Close()
+            End Sub
+        timer.Start()
+    End Sub
+
     Private Shared Sub AddThroughDialog(ByVal pane As Contacts, ByVal contactID As String, ByVal firstName As String, ByVal emailAddress As String)
         WhenDialogOpens(
             Sub(dialog)
@@ -127,6 +140,8 @@ Public Class AddInTests
         Console.SetOut(sent)
         Try
             pane.SendEmails.PerformClick()
+            ' The draft is closed now: a second click finds no compose window and sends nothing.
+            pane.SendEmails.PerformClick()
         Finally
             Console.SetOut(standardOutput)
         End Try
@@ -141,6 +156,10 @@ Public Class AddInTests
         Using dialog As New ContactInfo()
             WhenDialogOpens(
                 Sub(d)
+                    ' A Contact ID that is no number is refused with a message, and the dialog stays open.
+                    d.txtContactID.Text = "seven"
+                    WhenMessageBoxOpens()
+                    d.OK_Button.PerformClick()
                     d.txtContactID.Text = "7"
                     d.txtFirstName.Text = "Ada"
                     d.txtLastName.Text = "Lovelace"
