@@ -11,6 +11,11 @@ Public Class ContactInfo
     Public sEmailAddress As String
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' The Contact ID is stored as a number, so anything else keeps the dialog open to be corrected.
+        If txtContactID.Text <> "" AndAlso Not Integer.TryParse(txtContactID.Text, Nothing) Then
+            System.Windows.Forms.MessageBox.Show("Contact ID must be a whole number or left empty.", Me.Text)
+            Return
+        End If
         sContactID = txtContactID.Text
         sFirstName = txtFirstName.Text
         sLastName = txtLastName.Text
