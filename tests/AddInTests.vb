@@ -53,30 +53,27 @@ Public Class AddInTests
         Return pane.ContactsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.FormattedValue))).ToArray()
     End Function
 
-    ''' <summary>Runs the action on the ContactInfo dialog once it is shown modally.</summary>
-    Private Shared Sub WhenDialogOpens(ByVal action As Action(Of ContactInfo))
+    ''' <summary>Runs the action on the first visible form that matches, once it is shown modally.</summary>
+    Private Shared Sub WhenFormOpens(ByVal matches As Func(Of Form, Boolean), ByVal action As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog As ContactInfo = Application.OpenForms.OfType(Of ContactInfo)().FirstOrDefault(Function(f) f.Visible)
-                If dialog Is Nothing Then Return
+                Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso matches(f))
+                If form Is Nothing Then Return
                 timer.Dispose()
-                action(dialog)
+                action(form)
             End Sub
         timer.Start()
     End Sub
 
+    ''' <summary>Runs the action on the ContactInfo dialog once it is shown modally.</summary>
+    Private Shared Sub WhenDialogOpens(ByVal action As Action(Of ContactInfo))
+        WhenFormOpens(Function(f) TypeOf f Is ContactInfo, Sub(f) action(DirectCast(f, ContactInfo)))
+    End Sub
+
     ''' <summary>Closes the next message box once it is shown over the ContactInfo dialog.</summary>
     Private Shared Sub WhenMessageBoxOpens()
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not TypeOf f Is ContactInfo)
-                If box Is Nothing Then Return
-                timer.Dispose()
-                box.Close()
-            End Sub
-        timer.Start()
+        WhenFormOpens(Function(f) f.Modal AndAlso Not TypeOf f Is ContactInfo, Sub(f) f.Close())
     End Sub
 
     Private Shared Sub AddThroughDialog(ByVal pane As Contacts, ByVal contactID As String, ByVal firstName As String, ByVal emailAddress As String)
