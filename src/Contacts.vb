@@ -31,15 +31,15 @@ Public Class Contacts
         bContinue = True
         Dim newEmailItem As Outlook.MailItem
         Dim dataRow As ContactsDataSet.ContactsRow
-        Dim sujet As String = thisMessage.Subject
-        Dim corps As String = thisMessage.Body
+        Dim subject As String = thisMessage.Subject
+        Dim body As String = thisMessage.Body
 
         ' Each contact gets a separate message, so no recipient sees another's address. With no
         ' rows nothing is sent, but the draft is still discarded.
         For Each dataRow In Me.ContactsDataSet.Tables(0).Rows
             newEmailItem = Globals.ThisAddIn.Application.CreateItem(Outlook.OlItemType.olMailItem)
-            newEmailItem.Subject = sujet
-            newEmailItem.Body = corps
+            newEmailItem.Subject = subject
+            newEmailItem.Body = body
             newEmailItem.To = dataRow.EmailAddress
             newEmailItem.Send()
         Next
