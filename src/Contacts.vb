@@ -50,11 +50,12 @@ Public Class Contacts
     End Sub
 
     Private Sub ContactsDataGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContactsDataGridView.DoubleClick
-        Dim contactInfo As New ContactInfo
-        If contactInfo.ShowDialog() <> DialogResult.OK Then Return
-        ' A Contact ID left empty adds the contact with no ContactID.
-        contact = Me.ContactsDataSet.Contacts.AddContactsRow(contactInfo.sFirstName, contactInfo.sLastName, contactInfo.sEmailAddress, If(contactInfo.sContactID = "", 0, CInt(contactInfo.sContactID)), contactInfo.sCompanyName)
-        If contactInfo.sContactID = "" Then contact.SetContactIDNull()
-        Me.ContactsTableAdapter.Update(contact)
+        Using contactInfo As New ContactInfo
+            If contactInfo.ShowDialog() <> DialogResult.OK Then Return
+            ' A Contact ID left empty adds the contact with no ContactID.
+            contact = Me.ContactsDataSet.Contacts.AddContactsRow(contactInfo.sFirstName, contactInfo.sLastName, contactInfo.sEmailAddress, If(contactInfo.sContactID = "", 0, CInt(contactInfo.sContactID)), contactInfo.sCompanyName)
+            If contactInfo.sContactID = "" Then contact.SetContactIDNull()
+            Me.ContactsTableAdapter.Update(contact)
+        End Using
     End Sub
 End Class
